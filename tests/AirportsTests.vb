@@ -1,8 +1,4 @@
 Public Class AirportsTests
-    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
-
     <Fact>
     Public Sub SearchByCityListsEveryAirportOfThatCity()
         RunProgram(

@@ -20,6 +20,11 @@ Public Module Start
             System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         End If
     End Sub
+
+    ''' <summary>The values of one column of a grid, its new-row placeholder left out.</summary>
+    Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
 End Module
 
 Public Class ProgramTests
