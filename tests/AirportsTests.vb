@@ -15,7 +15,6 @@ Public Class AirportsTests
                 Assert.Equal({"LIMC", "LIML"}, Column(screen.AirpView, 0))
                 Assert.Equal({"ITALY", "ITALY"}, Column(screen.AirpView, 4))
                 Assert.False(screen.Label6.Visible)
-                screen.Close()
             End Sub)
     End Sub
 
@@ -51,7 +50,6 @@ Public Class AirportsTests
                 screen.Button2.PerformClick()
                 Assert.False(screen.IsDisposed)
                 Assert.Equal("", My.Forms.Form1.TextBox1.Text)
-                screen.Close()
             End Sub)
     End Sub
 End Class

@@ -1,21 +1,29 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts the program as Program.Main does and runs each job once the main window is shown.
+''' Starts the program through Program.Main, runs the job once the main window is shown, then
+''' closes every window left open. A main window that never shows ends the run as a failure.
 ''' </summary>
 Public Module Start
     Sub RunProgram(job As Action)
-        Dim failure As Exception = Nothing
+        Dim failure As Exception = New TimeoutException("Program.Main did not show My.Forms.Form1")
+        Dim watchdog As New Timer With {.Interval = 20000}
+        AddHandler watchdog.Tick, Sub() Application.Exit()
         AddHandler My.Forms.Form1.Shown,
             Sub()
+                failure = Nothing
                 Try
                     job()
                 Catch ex As Exception
                     failure = ex
                 End Try
-                My.Forms.Form1.Close()
+                For Each form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    form.Close()
+                Next
             End Sub
+        watchdog.Start()
         Program.Main()
+        watchdog.Dispose()
         If failure IsNot Nothing Then
             System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         End If
@@ -36,8 +44,6 @@ Public Class ProgramTests
                 Assert.True(My.Forms.Airports.Visible)
                 My.Forms.Form1.Button2.PerformClick()
                 Assert.True(My.Forms.RouteIn.Visible)
-                My.Forms.Airports.Close()
-                My.Forms.RouteIn.Close()
             End Sub)
     End Sub
 End Class

@@ -29,7 +29,6 @@ Public Class RouteInTests
                 Assert.Empty(Column(screen.RTEView, 0))
                 Assert.True(screen.Label2.Visible)
                 Assert.Equal("NOT FOUND!!!", screen.Label2.Text)
-                screen.Close()
             End Sub)
     End Sub
 
@@ -44,7 +43,6 @@ Public Class RouteInTests
                 Assert.Equal({"SRN", "VIC"}, Column(screen.CrossView, 0))
                 Assert.Equal({"45.644722", "45.633333"}, Column(screen.CrossView, 1))
                 Assert.Equal({"9.022222", "11.683333"}, Column(screen.CrossView, 2))
-                screen.Close()
             End Sub)
     End Sub
 
@@ -61,7 +59,6 @@ Public Class RouteInTests
                 Assert.Empty(Column(screen.CrossView, 0))
                 Assert.True(screen.Label2.Visible)
                 Assert.Equal("NOT FOUND!", screen.Label2.Text)
-                screen.Close()
             End Sub)
     End Sub
 
@@ -76,7 +73,6 @@ Public Class RouteInTests
                 Search(screen.RadioButton3, "XXXXX")
                 Assert.Empty(Column(screen.RTEView, 0))
                 Assert.Equal("NOT FOUND!!!", screen.Label2.Text)
-                screen.Close()
             End Sub)
     End Sub
 
@@ -89,7 +85,6 @@ Public Class RouteInTests
                 Search(screen.RadioButton3)
                 Assert.True(screen.Label2.Visible)
                 Assert.Equal("Insert a valid name!!!", screen.Label2.Text)
-                screen.Close()
             End Sub)
     End Sub
 End Class
