@@ -181,8 +181,9 @@ Public Class Airports
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' A count of 1 is just the new-row placeholder, meaning no results.
-        If AirpView.RowCount = 1 Then
+        ' A count of 1 is just the new-row placeholder, meaning no results. The placeholder holds
+        ' no airport, so selecting it does nothing.
+        If AirpView.RowCount = 1 OrElse AirpView.CurrentRow.IsNewRow Then
             Exit Sub
         End If
         Dim riga As Integer

@@ -27,6 +27,10 @@ Public Class AirportsTests
                 screen.RadioButton5.PerformClick()
                 screen.TextBox5.Text = "FRANCE"
                 screen.Button1.PerformClick()
+                screen.AirpView.CurrentCell = screen.AirpView.Rows(3).Cells(0)
+                screen.Button2.PerformClick()
+                Assert.False(screen.IsDisposed)
+                Assert.Equal("", My.Forms.Form1.TextBox1.Text)
                 screen.AirpView.CurrentCell = screen.AirpView.Rows(1).Cells(0)
                 screen.Button2.PerformClick()
                 Assert.True(screen.IsDisposed)
