@@ -41,8 +41,8 @@ Public Class RouteIn
         If TextBox1.Text <> "" Then
             Dim k As Integer = 0
             Dim i As Integer
-            ' The scan covers rows 0 to 70910, so the last array row is never searched.
-            For i = 0 To 70910
+            ' The scan covers every array row, 0 to 70911.
+            For i = 0 To 70911
                 ' TextBox1 forces upper case, so only upper-case names in the file can match.
                 If NavRTE(i, 0) = TextBox1.Text Then
                     ' Rows.Add inserts before the grid's trailing new-row, so the added row lands
@@ -65,7 +65,7 @@ Public Class RouteIn
         If TextBox4.Text <> "" Then
             Dim k As Integer = 0
             Dim i As Integer
-            For i = 0 To 70910
+            For i = 0 To 70911
                 If NavRTE(i, 2) = TextBox4.Text Then
                     RTEView.Rows.Add()
                     RTEView.Rows(k).Cells(0).Value = NavRTE(i, 0)
@@ -85,7 +85,7 @@ Public Class RouteIn
             If TextBox3.Text <> "" Then
                 Dim k As Integer = 0
                 Dim i As Integer
-                For i = 0 To 70910
+                For i = 0 To 70911
                     If NavRTE(i, 0) = TextBox2.Text Then
                         RTEView.Rows.Add()
                         RTEView.Rows(k).Cells(0).Value = NavRTE(i, 0)
@@ -102,7 +102,7 @@ Public Class RouteIn
                     Return
                 End If
                 k = 0
-                For i = 0 To 70910
+                For i = 0 To 70911
                     If NavRTE(i, 0) = TextBox3.Text Then
                         RTEView2.Rows.Add()
                         RTEView2.Rows(k).Cells(0).Value = NavRTE(i, 0)

@@ -29,6 +29,23 @@ Public Class RouteInTests
                 Assert.Empty(Column(screen.RTEView, 0))
                 Assert.True(screen.Label2.Visible)
                 Assert.Equal("NOT FOUND!!!", screen.Label2.Text)
+                ' A file that fills every row, with the searched route in the last one.
+                Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "FullRouteDatabase")
+                IO.Directory.CreateDirectory(IO.Path.Combine(folder, "Database"))
+                IO.File.WriteAllLines(IO.Path.Combine(folder, "Database", "wpNavRTE.txt"),
+                    Enumerable.Repeat("UF000 1 FILL 0.000000 0.000000", 70911).Concat({"UQ100 1 LAST 1.500000 2.500000"}))
+                Dim start = Environment.CurrentDirectory
+                screen.Close()
+                Environment.CurrentDirectory = folder
+                Try
+                    My.Forms.Form1.Button2.PerformClick()
+                Finally
+                    Environment.CurrentDirectory = start
+                End Try
+                Search(My.Forms.RouteIn.RadioButton1, "UQ100")
+                Assert.Equal({"LAST"}, Column(My.Forms.RouteIn.RTEView, 1))
+                Search(My.Forms.RouteIn.RadioButton3, "LAST")
+                Assert.Equal({"UQ100"}, Column(My.Forms.RouteIn.RTEView, 0))
             End Sub)
     End Sub
 
