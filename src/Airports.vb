@@ -189,7 +189,7 @@ Public Class Airports
         Dim riga As Integer
         riga = AirpView.CurrentRow.Index
         ' Passes ICAO code, name and city; the code and state are not sent.
-        Form1.InserimentoAirp(CStr(AirpView.Rows.Item(riga).Cells(0).Value), CStr(AirpView.Rows.Item(riga).Cells(2).Value), CStr(AirpView.Rows.Item(riga).Cells(3).Value))
+        Form1.InserimentoAirp(AirpView.Rows.Item(riga).Cells(0).Value, AirpView.Rows.Item(riga).Cells(2).Value, AirpView.Rows.Item(riga).Cells(3).Value)
         Me.Close()
     End Sub
 End Class
